@@ -1,0 +1,53 @@
+Partial Class frm_PracticeDemo
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txt_QuesAns As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_D As System.Windows.Forms.Label
+    Friend WithEvents lbl_Chap7_Ques As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_Ans As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl_Chap3_Ques As System.Windows.Forms.Label
+    Friend WithEvents txt_ChoiceAns As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_Chap6_Ques As System.Windows.Forms.Label
+    Friend WithEvents lbl_Chap2_Ques As System.Windows.Forms.Label
+    Friend WithEvents txt_DBPathALL As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_Chap8_Ques As System.Windows.Forms.Label
+    Friend WithEvents lbl_Chap4_Ques As System.Windows.Forms.Label
+    Friend WithEvents btn_PreviousQues As System.Windows.Forms.Button
+    Friend WithEvents lbl_Chap5_Ques As System.Windows.Forms.Label
+    Friend WithEvents btn_NextQues As System.Windows.Forms.Button
+    Friend WithEvents btn_SubmitQues As System.Windows.Forms.Button
+    Friend WithEvents btn_OptD As System.Windows.Forms.RadioButton
+    Friend WithEvents lbl_Chap1_Ques As System.Windows.Forms.Label
+    Friend WithEvents img_QuesImg As System.Windows.Forms.PictureBox
+    Friend WithEvents btn_AddQuesTask As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txt_QuesImg As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_Chap8 As System.Windows.Forms.LinkLabel
+    Friend WithEvents lbl_Chap4 As System.Windows.Forms.LinkLabel
+    Friend WithEvents lbl_Chap7 As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl_Chap3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents lbl_Chap6 As System.Windows.Forms.LinkLabel
+    Friend WithEvents lbl_Chap2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents lbl_Chap5 As System.Windows.Forms.LinkLabel
+    Friend WithEvents lbl_Chap1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents txt_QuesNameMar As System.Windows.Forms.TextBox
+    Friend WithEvents txt_QuesNameEng As System.Windows.Forms.TextBox
+    Friend WithEvents txt_OptDEng As System.Windows.Forms.TextBox
+    Friend WithEvents txt_OptCEng As System.Windows.Forms.TextBox
+    Friend WithEvents txt_OptBEng As System.Windows.Forms.TextBox
+    Friend WithEvents txt_OptAEng As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_OSver As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_OptC As System.Windows.Forms.RadioButton
+    Friend WithEvents btn_OptB As System.Windows.Forms.RadioButton
+    Friend WithEvents btn_OptA As System.Windows.Forms.RadioButton
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lbl_C As System.Windows.Forms.Label
+    Friend WithEvents lbl_B As System.Windows.Forms.Label
+    Friend WithEvents lbl_A As System.Windows.Forms.Label
+    Friend WithEvents txt_OptDMar As System.Windows.Forms.TextBox
+    Friend WithEvents txt_OptCMar As System.Windows.Forms.TextBox
+End Class
