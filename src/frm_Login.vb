@@ -12,9 +12,8 @@ Public Class frm_Login
     End Sub
     Function checkLogin()
 
-        ' Uses And, so this error shows only when both boxes are blank; one blank box gets the
-        ' wrong-credentials message.
-        If txt_UserName.Text = "" And txt_Password.Text = "" Then
+        ' Either box blank gets this error.
+        If txt_UserName.Text = "" Or txt_Password.Text = "" Then
 
             MsgBox("Never Allowed Blank User Name/Password.", MsgBoxStyle.Critical, "Login error")
             txt_UserName.Focus()

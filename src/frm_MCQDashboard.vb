@@ -20,18 +20,17 @@ Partial Public Class frm_MCQDashboard
         scrw = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width
         scrH = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height
 
-        ' Only the width gates practice, so a screen 1024 pixels wide passes at any height. It is
-        ' read from the primary screen, not the one this window is on.
-        If scrw >= 1024 Then
+        ' Both the width and the height gate practice. They are read from the primary screen, not
+        ' the one this window is on.
+        If scrw >= 1024 And scrH >= 768 Then
 
-            ' Reached only when the width check passes. The practice form opens modeless before
+            ' Reached only when the size check passes. The practice form opens modeless before
             ' the dashboard hides.
-            frm_Practice_Choice.Show()
+            frm_PracticeDemo.Show()
             Me.Hide()
         Else
 
 
-            ' The message names 1024 x 768, but only the width is compared above.
             MsgBox("Please Set your screen resolution at least : 1024 x 768")
 
 

@@ -16,11 +16,12 @@ Partial Public Class frm_PracticeDemo
 
     Private Sub btn_SearchQues_Click(sender As System.Object, e As System.EventArgs) Handles btn_SearchQues.Click
         ' Clearing a button that was set raises its CheckedChanged, and that handler writes the
-        ' button's text into txt_ChoiceAns.
+        ' button's text into txt_ChoiceAns, so the choice is cleared after them.
         btn_OptA.Checked = False
         btn_OptB.Checked = False
         btn_OptC.Checked = False
         btn_OptD.Checked = False
+        txt_ChoiceAns.Text = ""
         ' Question numbers shown to the user start at 1 and list indexes start at 0, so question 3
         ' reads item 2 of each list.
         txtQno = (Val(txt_QuesNo.Text)) - 1
