@@ -397,7 +397,7 @@ Partial Class frm_PracticeDemo
         'List_Ques
         '
         Me.List_Ques.FormattingEnabled = True
-        Me.List_Ques.Items.AddRange(New Object() {"What is the full form of CPU?", "Which of the following is an input device?", "Which shortcut key copies the selected text?", "Which storage device is shown in the picture?", "RAM is a volatile memory."})
+        Me.List_Ques.Items.AddRange(New Object() {"What is the full form of CPU?", "Which of the following is an input device?", "Which of the following is an operating system?", "Which storage device is shown in the picture?", "RAM is a volatile memory."})
         Me.List_Ques.Location = New System.Drawing.Point(340, 500)
         Me.List_Ques.Name = "List_Ques"
         Me.List_Ques.Size = New System.Drawing.Size(90, 50)
@@ -407,7 +407,7 @@ Partial Class frm_PracticeDemo
         'List_Ques_Mar
         '
         Me.List_Ques_Mar.FormattingEnabled = True
-        Me.List_Ques_Mar.Items.AddRange(New Object() {"CPU चे पूर्ण रूप काय आहे?", "खालीलपैकी कोणते इनपुट डिव्हाइस आहे?", "निवडलेला मजकूर कॉपी करण्यासाठी कोणती शॉर्टकट की वापरतात?", "चित्रात कोणते स्टोरेज डिव्हाइस दाखवले आहे?", "RAM ही अस्थिर (volatile) मेमरी आहे."})
+        Me.List_Ques_Mar.Items.AddRange(New Object() {"CPU चे पूर्ण रूप काय आहे?", "खालीलपैकी कोणते इनपुट डिव्हाइस आहे?", "खालीलपैकी कोणती ऑपरेटिंग सिस्टम आहे?", "चित्रात कोणते स्टोरेज डिव्हाइस दाखवले आहे?", "RAM ही अस्थिर (volatile) मेमरी आहे."})
         Me.List_Ques_Mar.Location = New System.Drawing.Point(440, 500)
         Me.List_Ques_Mar.Name = "List_Ques_Mar"
         Me.List_Ques_Mar.Size = New System.Drawing.Size(90, 50)
@@ -417,7 +417,7 @@ Partial Class frm_PracticeDemo
         'List_OptA
         '
         Me.List_OptA.FormattingEnabled = True
-        Me.List_OptA.Items.AddRange(New Object() {"Central Processing Unit", "Monitor", "Ctrl + V", "Hard Disk", "True"})
+        Me.List_OptA.Items.AddRange(New Object() {"Central Processing Unit", "Monitor", "MS Word", "Hard Disk", "True"})
         Me.List_OptA.Location = New System.Drawing.Point(540, 500)
         Me.List_OptA.Name = "List_OptA"
         Me.List_OptA.Size = New System.Drawing.Size(90, 50)
@@ -427,7 +427,7 @@ Partial Class frm_PracticeDemo
         'List_OptA_Mar
         '
         Me.List_OptA_Mar.FormattingEnabled = True
-        Me.List_OptA_Mar.Items.AddRange(New Object() {"सेंट्रल प्रोसेसिंग युनिट", "मॉनिटर", "Ctrl + V", "हार्ड डिस्क", "बरोबर"})
+        Me.List_OptA_Mar.Items.AddRange(New Object() {"सेंट्रल प्रोसेसिंग युनिट", "मॉनिटर", "एमएस वर्ड", "हार्ड डिस्क", "बरोबर"})
         Me.List_OptA_Mar.Location = New System.Drawing.Point(640, 500)
         Me.List_OptA_Mar.Name = "List_OptA_Mar"
         Me.List_OptA_Mar.Size = New System.Drawing.Size(90, 50)
@@ -437,7 +437,7 @@ Partial Class frm_PracticeDemo
         'List_OptB
         '
         Me.List_OptB.FormattingEnabled = True
-        Me.List_OptB.Items.AddRange(New Object() {"Computer Personal Unit", "Printer", "Ctrl + C", "CD-ROM", "False"})
+        Me.List_OptB.Items.AddRange(New Object() {"Computer Personal Unit", "Printer", "Windows", "CD-ROM", "False"})
         Me.List_OptB.Location = New System.Drawing.Point(740, 500)
         Me.List_OptB.Name = "List_OptB"
         Me.List_OptB.Size = New System.Drawing.Size(90, 50)
@@ -447,7 +447,7 @@ Partial Class frm_PracticeDemo
         'List_OptB_Mar
         '
         Me.List_OptB_Mar.FormattingEnabled = True
-        Me.List_OptB_Mar.Items.AddRange(New Object() {"कॉम्प्युटर पर्सनल युनिट", "प्रिंटर", "Ctrl + C", "सीडी-रॉम", "चूक"})
+        Me.List_OptB_Mar.Items.AddRange(New Object() {"कॉम्प्युटर पर्सनल युनिट", "प्रिंटर", "विंडोज", "सीडी-रॉम", "चूक"})
         Me.List_OptB_Mar.Location = New System.Drawing.Point(840, 500)
         Me.List_OptB_Mar.Name = "List_OptB_Mar"
         Me.List_OptB_Mar.Size = New System.Drawing.Size(90, 50)
@@ -457,7 +457,7 @@ Partial Class frm_PracticeDemo
         'List_OptC
         '
         Me.List_OptC.FormattingEnabled = True
-        Me.List_OptC.Items.AddRange(New Object() {"Central Program Utility", "Keyboard", "Ctrl + X", "Floppy Disk", "Null"})
+        Me.List_OptC.Items.AddRange(New Object() {"Central Program Utility", "Keyboard", "MS Excel", "Floppy Disk", "Null"})
         Me.List_OptC.Location = New System.Drawing.Point(240, 560)
         Me.List_OptC.Name = "List_OptC"
         Me.List_OptC.Size = New System.Drawing.Size(90, 50)
@@ -467,7 +467,7 @@ Partial Class frm_PracticeDemo
         'List_OptC_Mar
         '
         Me.List_OptC_Mar.FormattingEnabled = True
-        Me.List_OptC_Mar.Items.AddRange(New Object() {"सेंट्रल प्रोग्राम युटिलिटी", "कीबोर्ड", "Ctrl + X", "फ्लॉपी डिस्क", "Null"})
+        Me.List_OptC_Mar.Items.AddRange(New Object() {"सेंट्रल प्रोग्राम युटिलिटी", "कीबोर्ड", "एमएस एक्सेल", "फ्लॉपी डिस्क", "Null"})
         Me.List_OptC_Mar.Location = New System.Drawing.Point(340, 560)
         Me.List_OptC_Mar.Name = "List_OptC_Mar"
         Me.List_OptC_Mar.Size = New System.Drawing.Size(90, 50)
@@ -477,7 +477,7 @@ Partial Class frm_PracticeDemo
         'List_OptD
         '
         Me.List_OptD.FormattingEnabled = True
-        Me.List_OptD.Items.AddRange(New Object() {"Control Processing Unit", "Speaker", "Ctrl + Z", "Pen Drive", "Null"})
+        Me.List_OptD.Items.AddRange(New Object() {"Control Processing Unit", "Speaker", "Google Chrome", "Pen Drive", "Null"})
         Me.List_OptD.Location = New System.Drawing.Point(440, 560)
         Me.List_OptD.Name = "List_OptD"
         Me.List_OptD.Size = New System.Drawing.Size(90, 50)
@@ -487,7 +487,7 @@ Partial Class frm_PracticeDemo
         'List_OptD_Mar
         '
         Me.List_OptD_Mar.FormattingEnabled = True
-        Me.List_OptD_Mar.Items.AddRange(New Object() {"कंट्रोल प्रोसेसिंग युनिट", "स्पीकर", "Ctrl + Z", "पेन ड्राइव्ह", "Null"})
+        Me.List_OptD_Mar.Items.AddRange(New Object() {"कंट्रोल प्रोसेसिंग युनिट", "स्पीकर", "गूगल क्रोम", "पेन ड्राइव्ह", "Null"})
         Me.List_OptD_Mar.Location = New System.Drawing.Point(540, 560)
         Me.List_OptD_Mar.Name = "List_OptD_Mar"
         Me.List_OptD_Mar.Size = New System.Drawing.Size(90, 50)
