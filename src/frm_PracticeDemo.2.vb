@@ -27,14 +27,14 @@ Partial Public Class frm_PracticeDemo
         txtQno = (Val(txt_QuesNo.Text)) - 1
 
         ' Val returns 0 for blank or non-numeric text, so such input fails the lower bound and
-        ' lands in the Else branch. After the message the number resets to 1 and the search runs
-        ' again.
+        ' lands in the Else branch. After the message the number resets to 1, and the search runs
+        ' again if there is a question 1.
         If Val(txt_QuesNo.Text) <= Val(txt_QuesTot.Text) And Val(txt_QuesNo.Text) >= 1 Then
             search_EditQuestion()
         Else
             MsgBox("Enter Correct Numbers ", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Ques Number")
             txt_QuesNo.Text = 1
-            btn_SearchQues_Click(sender, New System.EventArgs)
+            If Val(txt_QuesTot.Text) >= 1 Then btn_SearchQues_Click(sender, New System.EventArgs)
         End If
     End Sub
     Private Sub search_EditQuestion()

@@ -73,6 +73,16 @@ Public Class PracticeTests
         AssertShows(1)
     End Sub
 
+    <Test, Timeout(10000)>
+    Public Sub WithNoQuestionsListedTheNumberMessageShowsOnce()
+        practice.Close()
+        Forms.frm_PracticeDemo = Nothing
+        practice = Forms.frm_PracticeDemo
+        practice.List_Ques.Items.Clear()
+        CollectionAssert.AreEqual({"Enter Correct Numbers "}, Said(Sub() practice.Show()))
+        CollectionAssert.AreEqual({"No such record found to Display !!!", "Enter Correct Numbers "}, Said(Sub() practice.btn_NextQues.PerformClick()))
+    End Sub
+
     <Test>
     Public Sub NextOnTheLastQuestionWrapsToTheFirst()
         Question(practice.List_Ques.Items.Count.ToString())
