@@ -1,4 +1,0 @@
-Partial Class frm_MCQDashboard
-    Inherits System.Windows.Forms.Form
-
-End Class
