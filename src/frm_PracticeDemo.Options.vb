@@ -40,35 +40,35 @@ Partial Public Class frm_PracticeDemo
     ''' Clicking an option's text checks its radio button. The other radio buttons clear
     ''' automatically only if all four share one parent container.
     ''' </summary>
-    Private Sub txt_OptAEng_MouseClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txt_OptAEng.MouseClick
+    Private Sub txt_OptAEng_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txt_OptAEng.MouseClick
         btn_OptA.Checked = True
     End Sub
 
-    Private Sub txt_OptAMar_MouseClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txt_OptAMar.MouseClick
+    Private Sub txt_OptAMar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txt_OptAMar.MouseClick
         btn_OptA.Checked = True
     End Sub
 
-    Private Sub txt_OptBEng_MouseClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txt_OptBEng.MouseClick
+    Private Sub txt_OptBEng_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txt_OptBEng.MouseClick
         btn_OptB.Checked = True
     End Sub
 
-    Private Sub txt_OptBMar_MouseClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txt_OptBMar.MouseClick
+    Private Sub txt_OptBMar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txt_OptBMar.MouseClick
         btn_OptB.Checked = True
     End Sub
 
-    Private Sub txt_OptCEng_MouseClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txt_OptCEng.MouseClick
+    Private Sub txt_OptCEng_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txt_OptCEng.MouseClick
         btn_OptC.Checked = True
     End Sub
 
-    Private Sub txt_OptCMar_MouseClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txt_OptCMar.MouseClick
+    Private Sub txt_OptCMar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txt_OptCMar.MouseClick
         btn_OptC.Checked = True
     End Sub
 
-    Private Sub txt_OptDEng_MouseClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txt_OptDEng.MouseClick
+    Private Sub txt_OptDEng_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txt_OptDEng.MouseClick
         btn_OptD.Checked = True
     End Sub
 
-    Private Sub txt_OptDMar_MouseClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txt_OptDMar.MouseClick
+    Private Sub txt_OptDMar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txt_OptDMar.MouseClick
         btn_OptD.Checked = True
     End Sub
 

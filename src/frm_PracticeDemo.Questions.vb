@@ -275,7 +275,7 @@ Partial Public Class frm_PracticeDemo
         Clipboard.SetText("Don't try again, Never done Copy process")
     End Sub
 
-    Private Sub txt_OptAEng_MouseClick(sender As System.Object, e As System.EventArgs) Handles txt_OptAEng.Click
+    Private Sub txt_OptAEng_Click(sender As System.Object, e As System.EventArgs) Handles txt_OptAEng.Click
         Clipboard.SetText("Don't try again, Never done Copy process")
     End Sub
 
