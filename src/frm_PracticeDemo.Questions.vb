@@ -24,7 +24,7 @@ Partial Public Class frm_PracticeDemo
         txt_ChoiceAns.Text = ""
         ' Question numbers shown to the user start at 1 and list indexes start at 0, so question 3
         ' reads item 2 of each list.
-        txtQno = (Val(txt_QuesNo.Text)) - 1
+        QuesIndex = (Val(txt_QuesNo.Text)) - 1
 
         ' Val returns 0 for blank or non-numeric text, so such input fails the lower bound and
         ' lands in the Else branch. After the message the number resets to 1, and the search runs
@@ -41,29 +41,29 @@ Partial Public Class frm_PracticeDemo
 
         Try 'Search Question
             If txt_QuesNo.Text >= 0 Then
-                txt_QuesNameEng.Text = List_Ques.Items.Item(txtQno) & vbCrLf & List_Ques_Mar.Items.Item(txtQno)
-                txt_QuesNameMar.Text = List_Ques_Mar.Items.Item(txtQno)
+                txt_QuesNameEng.Text = List_Ques.Items.Item(QuesIndex) & vbCrLf & List_Ques_Mar.Items.Item(QuesIndex)
+                txt_QuesNameMar.Text = List_Ques_Mar.Items.Item(QuesIndex)
 
                 ' The English box gets the English and the Marathi/Hindi text joined by a line
                 ' break, so it is never empty or "Null" by itself. Only the Marathi/Hindi value
                 ' decides whether the option below is hidden.
-                txt_OptAEng.Text = List_OptA.Items.Item(txtQno) & vbCrLf & List_OptA_Mar.Items.Item(txtQno)
-                txt_OptAMar.Text = List_OptA_Mar.Items.Item(txtQno)
+                txt_OptAEng.Text = List_OptA.Items.Item(QuesIndex) & vbCrLf & List_OptA_Mar.Items.Item(QuesIndex)
+                txt_OptAMar.Text = List_OptA_Mar.Items.Item(QuesIndex)
 
-                txt_OptBEng.Text = List_OptB.Items.Item(txtQno) & vbCrLf & List_OptB_Mar.Items.Item(txtQno)
-                txt_OptBMar.Text = List_OptB_Mar.Items.Item(txtQno)
+                txt_OptBEng.Text = List_OptB.Items.Item(QuesIndex) & vbCrLf & List_OptB_Mar.Items.Item(QuesIndex)
+                txt_OptBMar.Text = List_OptB_Mar.Items.Item(QuesIndex)
 
-                txt_OptCEng.Text = List_OptC.Items.Item(txtQno) & vbCrLf & List_OptC_Mar.Items.Item(txtQno)
-                txt_OptCMar.Text = List_OptC_Mar.Items.Item(txtQno)
+                txt_OptCEng.Text = List_OptC.Items.Item(QuesIndex) & vbCrLf & List_OptC_Mar.Items.Item(QuesIndex)
+                txt_OptCMar.Text = List_OptC_Mar.Items.Item(QuesIndex)
 
-                txt_OptDEng.Text = List_OptD.Items.Item(txtQno) & vbCrLf & List_OptD_Mar.Items.Item(txtQno)
-                txt_OptDMar.Text = List_OptD_Mar.Items.Item(txtQno)
+                txt_OptDEng.Text = List_OptD.Items.Item(QuesIndex) & vbCrLf & List_OptD_Mar.Items.Item(QuesIndex)
+                txt_OptDMar.Text = List_OptD_Mar.Items.Item(QuesIndex)
 
-                txt_QuesAns.Text = List_Ans.Items.Item(txtQno)
+                txt_QuesAns.Text = List_Ans.Items.Item(QuesIndex)
 
                 ' Only "Null", "null" or an empty entry hides the picture. Any other spelling,
                 ' such as "NULL", leaves it visible.
-                txt_QuesImg.Text = List_QuesImg.Items.Item(txtQno)
+                txt_QuesImg.Text = List_QuesImg.Items.Item(QuesIndex)
 
                 ' rc marks that a record was loaded. The placeholder block further down runs only
                 ' while rc is 0.

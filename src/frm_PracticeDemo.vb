@@ -29,7 +29,7 @@ Partial Public Class frm_PracticeDemo
     Friend WithEvents List_OptB As System.Windows.Forms.ListBox
     Friend WithEvents List_OptA As System.Windows.Forms.ListBox
 
-    Dim txtQno As Integer
+    Dim QuesIndex As Integer
     Dim rc As Integer
 
     ''' <summary>
